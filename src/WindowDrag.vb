@@ -1,4 +1,4 @@
-Module Module3
+Module WindowDrag
     Dim drag As Boolean
     Dim mousex As Integer
     Dim mousey As Integer
